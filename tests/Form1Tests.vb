@@ -1,5 +1,3 @@
-Imports AdditionalDialog
-
 ''' <summary>
 ''' Drives Form1 as the program does: Show runs Form1_Load, the buttons are pressed with PerformClick.
 ''' Each test works in a temporary folder of its own, since Form1 reads and writes fr3.dat there.
