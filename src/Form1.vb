@@ -50,20 +50,25 @@ Public Class Form1
             Exit Sub
         End Try
 
-        Input(Na, Setting)
-        ' This reverses the save formula: -3000 gives 10 - 3 = 7.
-        TrackBarSE.Value = CInt(10 - Setting / -1000)
-        Input(Na, Setting)
-        TrackBarBGM.Value = CInt(10 - Setting / -1000)
-        Input(Na, Setting)
-        If Setting = 1 Then CheckBox16bit.Checked = True Else CheckBox16bit.Checked = False
-        Input(Na, Setting)
-        If Setting = 1 Then CheckBoxNoBack.Checked = True Else CheckBoxNoBack.Checked = False
-        Input(Na, Setting)
-        If Setting = 1 Then RadioButtonFullScreen.Checked = True Else RadioButtonWindow.Checked = True
-        Input(Na, Setting)
-        If Setting = 0 Then RadioButton60.Checked = True _
-            Else If Setting = 1 Then RadioButton30.Checked = True Else RadioButton20.Checked = True
+        Try
+            Input(Na, Setting)
+            ' This reverses the save formula: -3000 gives 10 - 3 = 7.
+            TrackBarSE.Value = CInt(10 - Setting / -1000)
+            Input(Na, Setting)
+            TrackBarBGM.Value = CInt(10 - Setting / -1000)
+            Input(Na, Setting)
+            If Setting = 1 Then CheckBox16bit.Checked = True Else CheckBox16bit.Checked = False
+            Input(Na, Setting)
+            If Setting = 1 Then CheckBoxNoBack.Checked = True Else CheckBoxNoBack.Checked = False
+            Input(Na, Setting)
+            If Setting = 1 Then RadioButtonFullScreen.Checked = True Else RadioButtonWindow.Checked = True
+            Input(Na, Setting)
+            If Setting = 0 Then RadioButton60.Checked = True _
+                Else If Setting = 1 Then RadioButton30.Checked = True Else RadioButton20.Checked = True
+        Catch ex As Exception
+            MessageBox.Show("設定ファイルの読み込みに失敗しました。" & System.Environment.NewLine & "新規に作成します。", "追加設定", _
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
 
         FileClose(Na)
 

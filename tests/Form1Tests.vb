@@ -109,6 +109,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ShortFileShowsTheErrorAndIsSavedAgain()
+        IO.File.WriteAllText("fr3.dat", "-3000" & Environment.NewLine)
+        Using Dialog As New Form1()
+            Assert.Equal("追加設定", ErrorBoxOf(AddressOf Dialog.Show))
+            Find(Of Button)(Dialog, "ButtonEnter").PerformClick()
+        End Using
+        Assert.Equal(New String() {"-3000", "0", "0", "0", "0", "0"}, IO.File.ReadAllLines("fr3.dat"))
+    End Sub
+
+    <Fact>
     Public Sub EnterShowsTheErrorAndStaysOpenWhenTheFileIsLocked()
         IO.File.WriteAllText("fr3.dat", Sample)
         Using Dialog As New Form1()
