@@ -9,7 +9,7 @@ Public Class Form1
 
         Try
             FileOpen(Na, "fr3.dat", OpenMode.Output)
-        Catch ex As IO.IOException
+        Catch ex As Exception
             MessageBox.Show("設定ファイルの保存に失敗しました。", "追加設定", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
