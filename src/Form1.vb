@@ -5,10 +5,10 @@ Public Class Form1
     ''' alone shifts every later setting.
     ''' </summary>
     Private Sub ButtonEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEnter.Click
-        Dim Na As Integer = FreeFile()
+        Dim FileNumber As Integer = FreeFile()
 
         Try
-            FileOpen(Na, "fr3.dat", OpenMode.Output)
+            FileOpen(FileNumber, "fr3.dat", OpenMode.Output)
         Catch ex As Exception
             MessageBox.Show("設定ファイルの保存に失敗しました。", "追加設定", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -16,16 +16,16 @@ Public Class Form1
 
         ' Volumes are stored as (value - 10) * 1000, so slider 10 saves 0 and slider 7 saves
         ' -3000.
-        PrintLine(Na, ((TrackBarSE.Value - 10) * 1000).ToString())
-        PrintLine(Na, ((TrackBarBGM.Value - 10) * 1000).ToString())
-        If CheckBox16bit.Checked = True Then PrintLine(Na, "1") Else PrintLine(Na, "0")
-        If CheckBoxNoBack.Checked = True Then PrintLine(Na, "1") Else PrintLine(Na, "0")
-        If RadioButtonFullScreen.Checked = True Then PrintLine(Na, "1") Else PrintLine(Na, "0")
+        PrintLine(FileNumber, ((TrackBarSE.Value - 10) * 1000).ToString())
+        PrintLine(FileNumber, ((TrackBarBGM.Value - 10) * 1000).ToString())
+        If CheckBox16bit.Checked = True Then PrintLine(FileNumber, "1") Else PrintLine(FileNumber, "0")
+        If CheckBoxNoBack.Checked = True Then PrintLine(FileNumber, "1") Else PrintLine(FileNumber, "0")
+        If RadioButtonFullScreen.Checked = True Then PrintLine(FileNumber, "1") Else PrintLine(FileNumber, "0")
         ' Frame rate code: 0 is 60 FPS, 1 is 30, 2 is 20.
-        If RadioButton60.Checked = True Then PrintLine(Na, "0") _
-            Else If RadioButton30.Checked = True Then PrintLine(Na, "1") Else PrintLine(Na, "2")
+        If RadioButton60.Checked = True Then PrintLine(FileNumber, "0") _
+            Else If RadioButton30.Checked = True Then PrintLine(FileNumber, "1") Else PrintLine(FileNumber, "2")
 
-        FileClose(Na)
+        FileClose(FileNumber)
 
         Me.Close()
 
@@ -38,11 +38,11 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Na As Integer = FreeFile()
+        Dim FileNumber As Integer = FreeFile()
         Dim Setting As Integer
 
         Try
-            FileOpen(Na, "fr3.dat", OpenMode.Input)
+            FileOpen(FileNumber, "fr3.dat", OpenMode.Input)
         Catch ex As IO.IOException
             MessageBox.Show("設定ファイルの読み込みに失敗しました。" & System.Environment.NewLine & "新規に作成します。", "追加設定", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -51,18 +51,18 @@ Public Class Form1
         End Try
 
         Try
-            Input(Na, Setting)
+            Input(FileNumber, Setting)
             ' This reverses the save formula: -3000 gives 10 - 3 = 7.
             TrackBarSE.Value = CInt(10 - Setting / -1000)
-            Input(Na, Setting)
+            Input(FileNumber, Setting)
             TrackBarBGM.Value = CInt(10 - Setting / -1000)
-            Input(Na, Setting)
+            Input(FileNumber, Setting)
             If Setting = 1 Then CheckBox16bit.Checked = True Else CheckBox16bit.Checked = False
-            Input(Na, Setting)
+            Input(FileNumber, Setting)
             If Setting = 1 Then CheckBoxNoBack.Checked = True Else CheckBoxNoBack.Checked = False
-            Input(Na, Setting)
+            Input(FileNumber, Setting)
             If Setting = 1 Then RadioButtonFullScreen.Checked = True Else RadioButtonWindow.Checked = True
-            Input(Na, Setting)
+            Input(FileNumber, Setting)
             If Setting = 0 Then RadioButton60.Checked = True _
                 Else If Setting = 1 Then RadioButton30.Checked = True Else RadioButton20.Checked = True
         Catch ex As Exception
@@ -70,7 +70,7 @@ Public Class Form1
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        FileClose(Na)
+        FileClose(FileNumber)
 
     End Sub
 End Class
